@@ -1,6 +1,6 @@
 Friend Class UserForm1
     Private Sub CommandButton1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CommandButton1.Click
-        ' Hides without disposing; every command run builds a new form.
-        Me.Hide()
+        ' Closing a modeless form hides and disposes it; every command run builds a new form.
+        Me.Close()
     End Sub
 End Class

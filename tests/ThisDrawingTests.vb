@@ -23,11 +23,11 @@ Public Class ThisDrawingTests
     End Sub
 
     <Fact>
-    Public Sub CloseButtonHidesTheFormWithoutDisposingIt()
+    Public Sub CloseButtonHidesAndDisposesTheForm()
         Dim form = RunMyRoutine()
         CType(form.Controls("CommandButton1"), Button).PerformClick()
         Assert.False(form.Visible)
-        Assert.False(form.IsDisposed)
+        Assert.True(form.IsDisposed)
     End Sub
 
 End Class
